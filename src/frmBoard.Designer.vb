@@ -114,7 +114,7 @@ Partial Class frmBoard
         Me.lblCupSouth.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCupSouth.Location = New System.Drawing.Point(79, 239)
         Me.lblCupSouth.Name = "lblCupSouth"
-        Me.lblCupSouth.Size = New System.Drawing.Size(42, 24)
+        Me.lblCupSouth.Size = New System.Drawing.Size(42, 30)
         Me.lblCupSouth.TabIndex = 62
         Me.lblCupSouth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
@@ -124,7 +124,7 @@ Partial Class frmBoard
         Me.lblCupNorth.Font = New System.Drawing.Font("Microsoft Sans Serif", 18.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.lblCupNorth.Location = New System.Drawing.Point(513, 233)
         Me.lblCupNorth.Name = "lblCupNorth"
-        Me.lblCupNorth.Size = New System.Drawing.Size(44, 24)
+        Me.lblCupNorth.Size = New System.Drawing.Size(44, 30)
         Me.lblCupNorth.TabIndex = 56
         Me.lblCupNorth.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
