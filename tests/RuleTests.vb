@@ -1,0 +1,56 @@
+''' <summary>
+''' The sowing and end-of-game rules that the jobs rest on. These positions are set through the
+''' form's own board field, as no short line of play from a new game reaches them.
+''' </summary>
+<Apartment(Threading.ApartmentState.STA)>
+Public Class RuleTests
+    Private form As frmBoard
+
+    <SetUp>
+    Public Sub OpenBoard()
+        form = NewBoard()
+    End Sub
+
+    <TearDown>
+    Public Sub CloseBoard()
+        form.Close()
+    End Sub
+
+    <Test>
+    Public Sub TwelveSeedsSkipTheCupTheyStartFrom()
+        Press(form, "SouthStartsToolStripMenuItem")
+        SetPosition(form, {4, 4, 4, 12, 4, 4, 4, 4, 4, 4, 4, 4})
+        Assert.That(Sow(form, 3), [Is].Empty)
+        Assert.That(CupTexts(form), [Is].EqualTo({"5", "5", "5", "0", "6", "5", "5", "5", "5", "5", "5", "5"}))
+    End Sub
+
+    <Test>
+    Public Sub MoveThatWouldTakeAllTheOpponentsSeedsCapturesNothing()
+        Press(form, "SouthStartsToolStripMenuItem")
+        SetPosition(form, {4, 0, 0, 0, 0, 1, 1, 0, 0, 0, 0, 0})
+        Assert.That(Sow(form, 5), [Is].EqualTo({"That move would leave the opponent no seeds. Capture forfeit."}))
+        Assert.That(Cup(form, 6).Text, [Is].EqualTo("2"))
+        Assert.That(Find(form, "lblCupSouth").Text, [Is].EqualTo("0"))
+        Assert.That(EnabledCups(form), [Is].EqualTo({6}))
+    End Sub
+
+    <Test>
+    Public Sub GameEndsWhenAReplyWouldLeaveTheMoverNoSeeds()
+        Press(form, "NorthStartsToolStripMenuItem")
+        ' South's reply from cup 5 would make 3 in cup 6, North's last seeds.
+        SetPosition(form, {0, 0, 0, 0, 0, 1, 2, 0, 0, 0, 0, 1})
+        Assert.That(Sow(form, 11), [Is].EqualTo({"There is no move that leaves North seeds. Game over."}))
+        Assert.That(CupTexts(form).Take(6), [Is].All.EqualTo("0"))
+        Assert.That(Find(form, "lblCupSouth").Text, [Is].EqualTo("2"))
+        Assert.That(EnabledCups(form), [Is].Empty)
+    End Sub
+
+    <Test>
+    Public Sub GameGoesToStalemateAtFortySixSeedsBanked()
+        Press(form, "SouthStartsToolStripMenuItem")
+        SetPosition(form, {0, 0, 0, 1, 0, 1, 1, 0, 0, 0, 0, 1}, north:=22, south:=22)
+        Assert.That(Sow(form, 5), [Is].EqualTo({"Stalemate has been reached. Game over."}))
+        Assert.That({Find(form, "lblCupNorth").Text, Find(form, "lblCupSouth").Text}, [Is].EqualTo({"23", "25"}))
+        Assert.That({Find(form, "lblWinner").Text, Find(form, "lblSouthScore").Text}, [Is].EqualTo({"South Wins!", "1"}))
+    End Sub
+End Class
