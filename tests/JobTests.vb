@@ -1,21 +1,8 @@
 ''' <summary>
 ''' One test a job of the board, played through the real frmBoard.
 ''' </summary>
-<Apartment(Threading.ApartmentState.STA)>
 Public Class JobTests
-    Private form As frmBoard
-
-    <SetUp>
-    Public Sub OpenBoard()
-        form = NewBoard()
-    End Sub
-
-    <TearDown>
-    Public Sub CloseWindows()
-        For Each open In Application.OpenForms.Cast(Of Form).ToArray()
-            open.Close()
-        Next
-    End Sub
+    Inherits BoardTest
 
     <Test>
     Public Sub StartShowsTwelveCupsOfFourAndBlankTotals()

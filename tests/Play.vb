@@ -66,3 +66,21 @@ Module Play
         GetType(frmBoard).GetField("SScore", Hidden).SetValue(form, south)
     End Sub
 End Module
+
+''' <summary>Opens a new board before each test and closes every window after it.</summary>
+<Apartment(Threading.ApartmentState.STA)>
+Public MustInherit Class BoardTest
+    Protected form As frmBoard
+
+    <SetUp>
+    Public Sub OpenBoard()
+        form = NewBoard()
+    End Sub
+
+    <TearDown>
+    Public Sub CloseWindows()
+        For Each open In Application.OpenForms.Cast(Of Form).ToArray()
+            open.Close()
+        Next
+    End Sub
+End Class

@@ -2,19 +2,8 @@
 ''' The sowing and end-of-game rules that the jobs rest on. These positions are set through the
 ''' form's own board field, as no short line of play from a new game reaches them.
 ''' </summary>
-<Apartment(Threading.ApartmentState.STA)>
 Public Class RuleTests
-    Private form As frmBoard
-
-    <SetUp>
-    Public Sub OpenBoard()
-        form = NewBoard()
-    End Sub
-
-    <TearDown>
-    Public Sub CloseBoard()
-        form.Close()
-    End Sub
+    Inherits BoardTest
 
     <Test>
     Public Sub TwelveSeedsSkipTheCupTheyStartFrom()
