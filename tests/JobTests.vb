@@ -78,7 +78,6 @@ Public Class JobTests
         For Each clear In {"btnClear", "ExitToolStripMenuItem"}
             Press(form, "btnNewGame")
             Press(form, "btnStalemate")
-            Press(form, "btnNResigns")
             Press(form, "btnNewGame")
             Press(form, "btnSResigns")
             Press(form, clear)
