@@ -263,12 +263,12 @@ Public Class frmBoard
             MessageBox.Show("That move would leave the opponent no seeds. Capture forfeit.", "Message from Oware", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
         forfeit = False
-        ' Each of the next player's six moves is simulated. newcup is False if any one of them
-        ' leaves the player who just moved with an empty row.
+        ' Each of the next player's six moves is simulated. newcup is False only if none of them
+        ' leaves the player who just moved any seeds.
         If Northgoes = True Then
-            newcup = shadowsow(0, False) And shadowsow(1, False) And shadowsow(2, False) And shadowsow(3, False) And shadowsow(4, False) And shadowsow(5, False)
+            newcup = shadowsow(0, False) Or shadowsow(1, False) Or shadowsow(2, False) Or shadowsow(3, False) Or shadowsow(4, False) Or shadowsow(5, False)
         Else
-            newcup = shadowsow(6, False) And shadowsow(7, False) And shadowsow(8, False) And shadowsow(9, False) And shadowsow(10, False) And shadowsow(11, False)
+            newcup = shadowsow(6, False) Or shadowsow(7, False) Or shadowsow(8, False) Or shadowsow(9, False) Or shadowsow(10, False) Or shadowsow(11, False)
         End If
         If newcup = False Then
             forfeit = True

@@ -24,14 +24,22 @@ Public Class RuleTests
     End Sub
 
     <Test>
-    Public Sub GameEndsWhenAReplyWouldLeaveTheMoverNoSeeds()
+    Public Sub GameEndsOnlyWhenNoReplyLeavesTheMoverSeeds()
+        ' North's last seed empties North's row, and South's seeds in cups 0 and 1 cannot reach it.
         Press(form, "NorthStartsToolStripMenuItem")
-        ' South's reply from cup 5 would make 3 in cup 6, North's last seeds.
-        SetPosition(form, {0, 0, 0, 0, 0, 1, 2, 0, 0, 0, 0, 1})
+        SetPosition(form, {0, 1, 0, 0, 0, 0, 0, 0, 0, 0, 0, 1}, north:=22, south:=24)
         Assert.That(Sow(form, 11), [Is].EqualTo({"There is no move that leaves North seeds. Game over."}))
-        Assert.That(CupTexts(form).Take(6), [Is].All.EqualTo("0"))
-        Assert.That(Find(form, "lblCupSouth").Text, [Is].EqualTo("2"))
+        Assert.That({Find(form, "lblCupSouth").Text, Find(form, "lblWinner").Text}, [Is].EqualTo({"26", "South Wins!"}))
         Assert.That(EnabledCups(form), [Is].Empty)
+
+        ' South's cup 5 feeds North's empty row; or it would take all North's seeds, which is forfeit.
+        For Each position In {({0, 0, 0, 0, 0, 5, 0, 0, 0, 0, 0, 1}), ({0, 0, 0, 0, 0, 1, 2, 0, 0, 0, 0, 1})}
+            Press(form, "NorthStartsToolStripMenuItem")
+            SetPosition(form, position)
+            Assert.That(Sow(form, 11), [Is].Empty)
+            Assert.That(EnabledCups(form), [Is].EqualTo({0, 5}))
+            Press(form, "btnNResigns")
+        Next
     End Sub
 
     <Test>
