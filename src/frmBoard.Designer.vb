@@ -34,16 +34,16 @@ Partial Class frmBoard
         Me.lblCup9 = New System.Windows.Forms.Label()
         Me.lblCup8 = New System.Windows.Forms.Label()
         Me.lblCup7 = New System.Windows.Forms.Label()
+        Me.FileToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NewGameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.NewGameToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.NorthStartsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SouthStartsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ClearScoresToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ExitToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.GameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.NorthResignsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SouthResignsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DrawToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.StalemateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.HelpToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AboutToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.lblCup6 = New System.Windows.Forms.Label()
@@ -183,19 +183,19 @@ Partial Class frmBoard
         Me.lblCup7.TabIndex = 41
         Me.lblCup7.TextAlign = System.Drawing.ContentAlignment.MiddleCenter
         '
+        'FileToolStripMenuItem
+        '
+        Me.FileToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewGameToolStripMenuItem, Me.ClearScoresToolStripMenuItem, Me.ExitToolStripMenuItem})
+        Me.FileToolStripMenuItem.Name = "FileToolStripMenuItem"
+        Me.FileToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
+        Me.FileToolStripMenuItem.Text = "File"
+        '
         'NewGameToolStripMenuItem
         '
-        Me.NewGameToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewGameToolStripMenuItem1, Me.ExitToolStripMenuItem, Me.ExitToolStripMenuItem1})
+        Me.NewGameToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NorthStartsToolStripMenuItem, Me.SouthStartsToolStripMenuItem})
         Me.NewGameToolStripMenuItem.Name = "NewGameToolStripMenuItem"
-        Me.NewGameToolStripMenuItem.Size = New System.Drawing.Size(37, 20)
-        Me.NewGameToolStripMenuItem.Text = "File"
-        '
-        'NewGameToolStripMenuItem1
-        '
-        Me.NewGameToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NorthStartsToolStripMenuItem, Me.SouthStartsToolStripMenuItem})
-        Me.NewGameToolStripMenuItem1.Name = "NewGameToolStripMenuItem1"
-        Me.NewGameToolStripMenuItem1.Size = New System.Drawing.Size(138, 22)
-        Me.NewGameToolStripMenuItem1.Text = "New Game"
+        Me.NewGameToolStripMenuItem.Size = New System.Drawing.Size(138, 22)
+        Me.NewGameToolStripMenuItem.Text = "New Game"
         '
         'NorthStartsToolStripMenuItem
         '
@@ -209,21 +209,21 @@ Partial Class frmBoard
         Me.SouthStartsToolStripMenuItem.Size = New System.Drawing.Size(137, 22)
         Me.SouthStartsToolStripMenuItem.Text = "South Starts"
         '
+        'ClearScoresToolStripMenuItem
+        '
+        Me.ClearScoresToolStripMenuItem.Name = "ClearScoresToolStripMenuItem"
+        Me.ClearScoresToolStripMenuItem.Size = New System.Drawing.Size(138, 22)
+        Me.ClearScoresToolStripMenuItem.Text = "Clear Scores"
+        '
         'ExitToolStripMenuItem
         '
         Me.ExitToolStripMenuItem.Name = "ExitToolStripMenuItem"
         Me.ExitToolStripMenuItem.Size = New System.Drawing.Size(138, 22)
-        Me.ExitToolStripMenuItem.Text = "Clear Scores"
-        '
-        'ExitToolStripMenuItem1
-        '
-        Me.ExitToolStripMenuItem1.Name = "ExitToolStripMenuItem1"
-        Me.ExitToolStripMenuItem1.Size = New System.Drawing.Size(138, 22)
-        Me.ExitToolStripMenuItem1.Text = "Exit"
+        Me.ExitToolStripMenuItem.Text = "Exit"
         '
         'GameToolStripMenuItem
         '
-        Me.GameToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NorthResignsToolStripMenuItem, Me.SouthResignsToolStripMenuItem, Me.DrawToolStripMenuItem})
+        Me.GameToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NorthResignsToolStripMenuItem, Me.SouthResignsToolStripMenuItem, Me.StalemateToolStripMenuItem})
         Me.GameToolStripMenuItem.Name = "GameToolStripMenuItem"
         Me.GameToolStripMenuItem.Size = New System.Drawing.Size(50, 20)
         Me.GameToolStripMenuItem.Text = "Game"
@@ -240,11 +240,11 @@ Partial Class frmBoard
         Me.SouthResignsToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
         Me.SouthResignsToolStripMenuItem.Text = "South Resigns"
         '
-        'DrawToolStripMenuItem
+        'StalemateToolStripMenuItem
         '
-        Me.DrawToolStripMenuItem.Name = "DrawToolStripMenuItem"
-        Me.DrawToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
-        Me.DrawToolStripMenuItem.Text = "Stalemate"
+        Me.StalemateToolStripMenuItem.Name = "StalemateToolStripMenuItem"
+        Me.StalemateToolStripMenuItem.Size = New System.Drawing.Size(152, 22)
+        Me.StalemateToolStripMenuItem.Text = "Stalemate"
         '
         'HelpToolStripMenuItem
         '
@@ -510,7 +510,7 @@ Partial Class frmBoard
         '
         'MenuStrip1
         '
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.NewGameToolStripMenuItem, Me.GameToolStripMenuItem, Me.HelpToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.FileToolStripMenuItem, Me.GameToolStripMenuItem, Me.HelpToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(594, 24)
@@ -578,16 +578,16 @@ Partial Class frmBoard
     Friend WithEvents lblCup9 As Label
     Friend WithEvents lblCup8 As Label
     Friend WithEvents lblCup7 As Label
+    Friend WithEvents FileToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents NewGameToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents NewGameToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents NorthStartsToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents SouthStartsToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents ClearScoresToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents ExitToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents ExitToolStripMenuItem1 As ToolStripMenuItem
     Friend WithEvents GameToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents NorthResignsToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents SouthResignsToolStripMenuItem As ToolStripMenuItem
-    Friend WithEvents DrawToolStripMenuItem As ToolStripMenuItem
+    Friend WithEvents StalemateToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents HelpToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents AboutToolStripMenuItem As ToolStripMenuItem
     Friend WithEvents lblCup6 As Label

@@ -29,13 +29,13 @@ Public Class frmBoard
         btnStalemate.Enabled = False
         btnNResigns.Enabled = False
         btnSResigns.Enabled = False
-        DrawToolStripMenuItem.Enabled = False
+        StalemateToolStripMenuItem.Enabled = False
         NorthResignsToolStripMenuItem.Enabled = False
         SouthResignsToolStripMenuItem.Enabled = False
         lblCupNorth.Text = NScore
         lblCupSouth.Text = SScore
     End Sub
-    Private Sub ExitToolStripMenuItem1_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem1.Click
+    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
         Close()
     End Sub
 
@@ -43,7 +43,7 @@ Public Class frmBoard
         Close()
     End Sub
 
-    Private Sub ExitToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ExitToolStripMenuItem.Click
+    Private Sub ClearScoresToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ClearScoresToolStripMenuItem.Click
         clear_totals()
     End Sub
 
@@ -110,7 +110,7 @@ Public Class frmBoard
         Stalemate()
     End Sub
 
-    Private Sub DrawToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DrawToolStripMenuItem.Click
+    Private Sub StalemateToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StalemateToolStripMenuItem.Click
         Stalemate()
     End Sub
 
@@ -158,13 +158,13 @@ Public Class frmBoard
         btnNResigns.Enabled = True
         btnSResigns.Enabled = True
         btnNewGame.Enabled = False
-        DrawToolStripMenuItem.Enabled = True
+        StalemateToolStripMenuItem.Enabled = True
         NorthResignsToolStripMenuItem.Enabled = True
         SouthResignsToolStripMenuItem.Enabled = True
         btnClear.Enabled = False
-        ExitToolStripMenuItem.Enabled = False
+        ClearScoresToolStripMenuItem.Enabled = False
 
-        NewGameToolStripMenuItem1.Enabled = False
+        NewGameToolStripMenuItem.Enabled = False
         lblWinner.Text = ""
     End Sub
 
@@ -485,13 +485,13 @@ Public Class frmBoard
         btnSResigns.Enabled = False
         btnStalemate.Enabled = False
         btnNewGame.Enabled = True
-        DrawToolStripMenuItem.Enabled = False
+        StalemateToolStripMenuItem.Enabled = False
         NorthResignsToolStripMenuItem.Enabled = False
         SouthResignsToolStripMenuItem.Enabled = False
         btnClear.Enabled = True
-        ExitToolStripMenuItem.Enabled = True
+        ClearScoresToolStripMenuItem.Enabled = True
 
-        NewGameToolStripMenuItem1.Enabled = True
+        NewGameToolStripMenuItem.Enabled = True
     End Sub
     ''' <summary>
     ''' Each player keeps the seeds on their own side of the board.

@@ -54,7 +54,7 @@ Public Class JobTests
 
         Press(form, "btnNewGame")
         Sow(form, 8)
-        Press(form, "DrawToolStripMenuItem")
+        Press(form, "StalemateToolStripMenuItem")
         Assert.That({Find(form, "lblCupNorth").Text, Find(form, "lblCupSouth").Text}, [Is].EqualTo({"23", "25"}))
         Assert.That({Find(form, "lblWinner").Text, Find(form, "lblSouthScore").Text}, [Is].EqualTo({"South Wins!", "1"}))
     End Sub
@@ -75,7 +75,7 @@ Public Class JobTests
 
     <Test>
     Public Sub ClearScoresBlanksTheTotals()
-        For Each clear In {"btnClear", "ExitToolStripMenuItem"}
+        For Each clear In {"btnClear", "ClearScoresToolStripMenuItem"}
             Press(form, "btnNewGame")
             Press(form, "btnStalemate")
             Press(form, "btnNewGame")
@@ -90,7 +90,7 @@ Public Class JobTests
         Press(form, "btnExit")
         Assert.That(form.IsDisposed, [Is].True)
         form = NewBoard()
-        Press(form, "ExitToolStripMenuItem1")
+        Press(form, "ExitToolStripMenuItem")
         Assert.That(form.IsDisposed, [Is].True)
     End Sub
 
