@@ -62,7 +62,7 @@ Partial Class frmBoard
         Me.optSouthStarts = New System.Windows.Forms.RadioButton()
         Me.optNorthStarts = New System.Windows.Forms.RadioButton()
         Me.lblDrawScoreLabel = New System.Windows.Forms.Label()
-        Me.lblSouthScoreLabe = New System.Windows.Forms.Label()
+        Me.lblSouthScoreLabel = New System.Windows.Forms.Label()
         Me.lblNorthScoreLabel = New System.Windows.Forms.Label()
         Me.lblScore = New System.Windows.Forms.Label()
         Me.lblWinner = New System.Windows.Forms.Label()
@@ -429,15 +429,15 @@ Partial Class frmBoard
         Me.lblDrawScoreLabel.TabIndex = 57
         Me.lblDrawScoreLabel.Text = "Draws"
         '
-        'lblSouthScoreLabe
+        'lblSouthScoreLabel
         '
-        Me.lblSouthScoreLabe.AutoSize = True
-        Me.lblSouthScoreLabe.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.lblSouthScoreLabe.Location = New System.Drawing.Point(361, 111)
-        Me.lblSouthScoreLabe.Name = "lblSouthScoreLabe"
-        Me.lblSouthScoreLabe.Size = New System.Drawing.Size(64, 24)
-        Me.lblSouthScoreLabe.TabIndex = 58
-        Me.lblSouthScoreLabe.Text = "South"
+        Me.lblSouthScoreLabel.AutoSize = True
+        Me.lblSouthScoreLabel.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.lblSouthScoreLabel.Location = New System.Drawing.Point(361, 111)
+        Me.lblSouthScoreLabel.Name = "lblSouthScoreLabel"
+        Me.lblSouthScoreLabel.Size = New System.Drawing.Size(64, 24)
+        Me.lblSouthScoreLabel.TabIndex = 58
+        Me.lblSouthScoreLabel.Text = "South"
         '
         'lblNorthScoreLabel
         '
@@ -546,7 +546,7 @@ Partial Class frmBoard
         Me.Controls.Add(Me.lblNorthScore)
         Me.Controls.Add(Me.lblCup5)
         Me.Controls.Add(Me.lblDrawScoreLabel)
-        Me.Controls.Add(Me.lblSouthScoreLabe)
+        Me.Controls.Add(Me.lblSouthScoreLabel)
         Me.Controls.Add(Me.lblNorthScoreLabel)
         Me.Controls.Add(Me.lblScore)
         Me.Controls.Add(Me.lblWinner)
@@ -606,7 +606,7 @@ Partial Class frmBoard
     Friend WithEvents optSouthStarts As RadioButton
     Friend WithEvents optNorthStarts As RadioButton
     Friend WithEvents lblDrawScoreLabel As Label
-    Friend WithEvents lblSouthScoreLabe As Label
+    Friend WithEvents lblSouthScoreLabel As Label
     Friend WithEvents lblNorthScoreLabel As Label
     Friend WithEvents lblScore As Label
     Friend WithEvents lblWinner As Label
