@@ -230,8 +230,8 @@ Public Class frmBoard
     ''' </summary>
     Private Sub Sow(source As Integer)
         Dim capture As Boolean
-        Dim forfeit As Boolean
-        Dim newcup As Boolean
+        Dim gameover As Boolean
+        Dim moverkeepsseeds As Boolean
         Dim i As Integer
         ' The forfeit test must run before the real sowing changes board.
         capture = shadowsow(source, True)
@@ -262,16 +262,16 @@ Public Class frmBoard
         Else
             MessageBox.Show("That move would leave the opponent no seeds. Capture forfeit.", "Message from Oware", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
-        forfeit = False
-        ' Each of the next player's six moves is simulated. newcup is False only if none of them
-        ' leaves the player who just moved any seeds.
+        gameover = False
+        ' Each of the next player's six moves is simulated. moverkeepsseeds is False only if none of
+        ' them leaves the player who just moved any seeds.
         If Northgoes = True Then
-            newcup = shadowsow(0, False) Or shadowsow(1, False) Or shadowsow(2, False) Or shadowsow(3, False) Or shadowsow(4, False) Or shadowsow(5, False)
+            moverkeepsseeds = shadowsow(0, False) Or shadowsow(1, False) Or shadowsow(2, False) Or shadowsow(3, False) Or shadowsow(4, False) Or shadowsow(5, False)
         Else
-            newcup = shadowsow(6, False) Or shadowsow(7, False) Or shadowsow(8, False) Or shadowsow(9, False) Or shadowsow(10, False) Or shadowsow(11, False)
+            moverkeepsseeds = shadowsow(6, False) Or shadowsow(7, False) Or shadowsow(8, False) Or shadowsow(9, False) Or shadowsow(10, False) Or shadowsow(11, False)
         End If
-        If newcup = False Then
-            forfeit = True
+        If moverkeepsseeds = False Then
+            gameover = True
 
             ' The game ends here and the next player keeps the seeds left in their own row.
             If Northgoes = True Then
@@ -294,7 +294,7 @@ Public Class frmBoard
             endgame()
         End If
         ' The turn only passes when the game has not been ended above.
-        If forfeit = False Then
+        If gameover = False Then
             If Northgoes = True Then
                 Northgoes = False
                 GoSouth()
@@ -309,11 +309,11 @@ Public Class frmBoard
     End Sub
 
     ''' <summary>
-    ''' Plays the move on a copy of the board and reports whether it may capture. True as forfeit
+    ''' Plays the move on a copy of the board and reports whether it may capture. ownmove True
     ''' means the mover's own move; False means a reply by the player who moves next, while
     ''' Northgoes still names the player who just moved.
     ''' </summary>
-    Private Function shadowsow(source As Integer, forfeit As Boolean)
+    Private Function shadowsow(source As Integer, ownmove As Boolean)
 
 
         ' A fresh copy on every call keeps one simulation from seeing another's seeds and leaves
@@ -338,17 +338,17 @@ Public Class frmBoard
             End If
         End While
         ' i is the last cup sown, where any capture starts.
-        Return shadowcaptureseeds(i, forfeit)
+        Return shadowcaptureseeds(i, ownmove)
     End Function
     ''' <summary>
     ''' Returns False when the simulated capture leaves the row under test empty. That row is the
-    ''' opponent's when forfeit is True and the mover's when it is False.
+    ''' opponent's when ownmove is True and the mover's when it is False.
     ''' </summary>
-    Private Function shadowcaptureseeds(seedcup As Integer, forfeit As Boolean)
+    Private Function shadowcaptureseeds(seedcup As Integer, ownmove As Boolean)
         Dim capture As Boolean
-        Dim newcup As Boolean
+        Dim rowempty As Boolean
         capture = True
-        If forfeit = True Then
+        If ownmove = True Then
 
             If seedcup >= 6 Then
                 ' Seeds are only taken from the opponent's row, walking backwards from the landing
@@ -369,13 +369,13 @@ Public Class frmBoard
                 End While
             End If
             If Northgoes = True Then
-                newcup = (shadowboard(0) = 0 And shadowboard(1) = 0 And shadowboard(2) = 0 And shadowboard(3) = 0 And shadowboard(4) = 0 And shadowboard(5) = 0)
-                If newcup = True Then
+                rowempty = (shadowboard(0) = 0 And shadowboard(1) = 0 And shadowboard(2) = 0 And shadowboard(3) = 0 And shadowboard(4) = 0 And shadowboard(5) = 0)
+                If rowempty = True Then
                     capture = False
                 End If
             Else
-                newcup = (shadowboard(6) = 0 And shadowboard(7) = 0 And shadowboard(8) = 0 And shadowboard(9) = 0 And shadowboard(10) = 0 And shadowboard(11) = 0)
-                If newcup = True Then
+                rowempty = (shadowboard(6) = 0 And shadowboard(7) = 0 And shadowboard(8) = 0 And shadowboard(9) = 0 And shadowboard(10) = 0 And shadowboard(11) = 0)
+                If rowempty = True Then
                     capture = False
                 End If
             End If
@@ -395,13 +395,13 @@ Public Class frmBoard
                 End While
             End If
             If Northgoes = False Then
-                newcup = (shadowboard(0) = 0 And shadowboard(1) = 0 And shadowboard(2) = 0 And shadowboard(3) = 0 And shadowboard(4) = 0 And shadowboard(5) = 0)
-                If newcup = True Then
+                rowempty = (shadowboard(0) = 0 And shadowboard(1) = 0 And shadowboard(2) = 0 And shadowboard(3) = 0 And shadowboard(4) = 0 And shadowboard(5) = 0)
+                If rowempty = True Then
                     capture = False
                 End If
             Else
-                newcup = (shadowboard(6) = 0 And shadowboard(7) = 0 And shadowboard(8) = 0 And shadowboard(9) = 0 And shadowboard(10) = 0 And shadowboard(11) = 0)
-                If newcup = True Then
+                rowempty = (shadowboard(6) = 0 And shadowboard(7) = 0 And shadowboard(8) = 0 And shadowboard(9) = 0 And shadowboard(10) = 0 And shadowboard(11) = 0)
+                If rowempty = True Then
                     capture = False
                 End If
             End If
@@ -438,31 +438,31 @@ Public Class frmBoard
     ''' Of the 48 seeds, more than 24 wins and 24 each is a draw.
     ''' </summary>
     Private Sub checkforresult()
-        Dim shallbepaused As Boolean
-        shallbepaused = False
+        Dim resultfound As Boolean
+        resultfound = False
         If NScore > 24 Then
-            shallbepaused = True
+            resultfound = True
             NTotal = NTotal + 1
             lblNorthScore.Text = NTotal
             lblWinner.Text = "North Wins!"
             endgame()
         End If
         If SScore > 24 Then
-            shallbepaused = True
+            resultfound = True
             STotal = STotal + 1
             lblSouthScore.Text = STotal
             endgame()
             lblWinner.Text = "South Wins!"
         End If
         If (NScore = 24 And SScore = 24) Then
-            shallbepaused = True
+            resultfound = True
             DrawTotal = DrawTotal + 1
             lblDrawScore.Text = DrawTotal
             lblWinner.Text = "Draw"
             endgame()
         End If
-        ' shallbepaused stops a finished game from also being sent to Stalemate.
-        If shallbepaused = False Then
+        ' resultfound stops a finished game from also being sent to Stalemate.
+        If resultfound = False Then
             ' At 46 or more banked, at most 2 seeds remain, for example 23 and 23 with 2 on the
             ' board.
             If NScore + SScore >= 46 Then
