@@ -479,8 +479,6 @@ Public Class frmBoard
             cup(i).Enabled = False
         Next
 
-        btnStalemate.Enabled = False
-        btnStalemate.Enabled = True
         btnNResigns.Enabled = False
         btnSResigns.Enabled = False
         btnStalemate.Enabled = False
