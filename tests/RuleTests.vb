@@ -1,5 +1,5 @@
 ''' <summary>
-''' The sowing and end-of-game rules that the jobs rest on. These positions are set through the
+''' The sowing and end-of-game rules that play rests on. These positions are set through the
 ''' form's own board and score fields, as no short line of play from a new game reaches them.
 ''' </summary>
 Public Class RuleTests

@@ -1,7 +1,7 @@
 ''' <summary>
-''' One test a job of the board, played through the real frmBoard.
+''' One test for each thing a player does on the board, played through the real frmBoard.
 ''' </summary>
-Public Class JobTests
+Public Class GameTests
     Inherits BoardTest
 
     <Test>
